@@ -29,6 +29,20 @@ Public MustInherit Class Cenario
         Return Cipa2021.My.MyProject.Forms.frmCipa2021
     End Function
 
+    ''' <summary>Types a number and confirms it, as the voter does with Enter.</summary>
+    Protected Shared Sub Vota(tela As frmCipa2021, numero As String)
+        tela.TextBox1.Text = numero
+        tela.btnConfirmar.PerformClick()
+    End Sub
+
+    ''' <summary>The voting screen with "00" typed, which shows the report.</summary>
+    Protected Function Relatorio() As frmCipa2021
+        Dim tela = Urna()
+        tela.TextBox1.Text = "0"
+        tela.TextBox1.Text = "00"
+        Return tela
+    End Function
+
     Protected Function Consulta(sql As String, ParamArray valores() As Object) As Object
         Using conexao As New SqliteConnection("Data Source=" & banco)
             conexao.Open()

@@ -16,8 +16,7 @@ Public Class RegrasTests
     Public Sub A_second_vote_for_the_same_candidate_counts_again()
         Dim tela = Urna()
         For voto = 1 To 2
-            tela.TextBox1.Text = "3"
-            tela.btnConfirmar.PerformClick()
+            Vota(tela, "3")
         Next
         Assert.Equal(2L, Votos(3))
     End Sub
@@ -25,8 +24,7 @@ Public Class RegrasTests
     <Fact>
     Public Sub After_a_vote_the_voting_screen_waits_for_the_next_voter()
         Dim tela = Urna()
-        tela.TextBox1.Text = "3"
-        tela.btnConfirmar.PerformClick()
+        Vota(tela, "3")
         Assert.False(tela.lblJoel2.Visible)
         Assert.Equal(Drawing.Color.LightBlue, tela.btnN3.BackColor)
         Assert.Equal(Drawing.Color.Maroon, tela.Panel2.BackColor)

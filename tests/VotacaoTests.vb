@@ -24,20 +24,17 @@ Public Class VotacaoTests
     <Fact>
     Public Sub Confirming_adds_one_vote_to_the_chosen_candidate_only()
         Dim tela = Urna()
-        tela.TextBox1.Text = "3"
-        tela.btnConfirmar.PerformClick()
+        Vota(tela, "3")
         Assert.Equal(1L, Votos(3))
         Assert.Equal("", tela.TextBox1.Text)
-        tela.TextBox1.Text = "7"
-        tela.btnConfirmar.PerformClick()
+        Vota(tela, "7")
         Assert.Equal({1L, 1L}, {Votos(3), Votos(7)})
     End Sub
 
     <Fact>
     Public Sub Confirmation_screen_closes_itself_on_the_eleventh_tick()
         Dim tela = Urna()
-        tela.TextBox1.Text = "3"
-        tela.btnConfirmar.PerformClick()
+        Vota(tela, "3")
         Dim confirmacao = Cipa2021.My.MyProject.Forms.frmTela
         confirmacao.Timer1.Stop()
         For tique = 1 To 10
@@ -53,9 +50,7 @@ Public Class VotacaoTests
     Public Sub Typing_00_shows_the_report_with_the_total_of_votes()
         DaVotos(2, 4)
         DaVotos(8, 7)
-        Dim tela = Urna()
-        tela.TextBox1.Text = "0"
-        tela.TextBox1.Text = "00"
+        Dim tela = Relatorio()
         Assert.True(tela.dgwCarrega.Visible)
         Assert.Equal(9, tela.dgwCarrega.Rows.Count)
         Assert.Equal("Total de votos computados: " & Consulta("SELECT SUM(votos) FROM Candidatos"), tela.txtTotalVoto.Text)
@@ -65,18 +60,14 @@ Public Class VotacaoTests
     Public Sub Clicking_the_logo_in_the_report_puts_the_most_voted_first()
         DaVotos(2, 4)
         DaVotos(8, 7)
-        Dim tela = Urna()
-        tela.TextBox1.Text = "0"
-        tela.TextBox1.Text = "00"
+        Dim tela = Relatorio()
         Dispara(tela.PictureBox1, "MouseClick", New MouseEventArgs(MouseButtons.Left, 1, 0, 0, 0))
         Assert.Equal({"Helena Dias", "Beatriz Prado"}, tela.dgwCarrega.Rows.Cast(Of DataGridViewRow).Take(2).Select(Function(r) r.Cells("nome").Value))
     End Sub
 
     <Fact>
     Public Sub Clicking_the_title_leaves_the_report()
-        Dim tela = Urna()
-        tela.TextBox1.Text = "0"
-        tela.TextBox1.Text = "00"
+        Dim tela = Relatorio()
         Dispara(tela.Label3, "Click", EventArgs.Empty)
         Assert.False(tela.dgwCarrega.Visible)
         Assert.False(tela.txtTotalVoto.Visible)
