@@ -505,9 +505,14 @@ Public Class frmCipa2021
     ''' <summary>
     ''' Order matters. carregaVotos must read the filtered row before CarregaDados reloads the full
     ''' list. limpartexto clears TextBox1 before somaVotos, so the TextChanged that somaVotos raises
-    ''' finds no code.
+    ''' finds no code. With no candidate's digit typed, the full list's current row is nobody's
+    ''' choice, so nothing is voted and the code box takes the keys again.
     ''' </summary>
     Private Sub btnConfirmar_Click(sender As Object, e As EventArgs) Handles btnConfirmar.Click
+        If Val(TextBox1.Text) = 0 Then
+            TextBox1.Focus()
+            Exit Sub
+        End If
         fotosPqnasEntram()
         carregaVotos()
         ' Option Strict is off, so the text is converted to a number and 1 is added: "3" becomes
@@ -567,23 +572,23 @@ Public Class frmCipa2021
     End Sub
 
     ''' <summary>
-    ''' picAllex.Visible is the only state checked. It is true on the idle screen and also while
-    ''' candidate 1 is enlarged.
+    ''' lblAllex.Visible is the only state checked. It is true on the idle screen only: choosing any
+    ''' candidate, candidate 1 too, hides the small names.
     ''' </summary>
     Private Sub Panel1_MouseClick(sender As Object, e As MouseEventArgs) Handles Panel1.MouseClick
         MsgBox("Não é possível utilizar o mouse, use somente as teclas numéricas!", MsgBoxStyle.Information, "NTI_Escola")
-        If (picAllex.Visible = True) Then
+        If (lblAllex.Visible = True) Then
             TextBox1.Focus()
-        ElseIf (picAllex.Visible <> True) Then
+        ElseIf (lblAllex.Visible <> True) Then
             btnConfirmar.Focus()
         End If
     End Sub
 
     Private Sub btnConfirmar_MouseHover(sender As Object, e As EventArgs) Handles btnConfirmar.MouseHover
         MsgBox("Não é possível utilizar o mouse, use somente as teclas numéricas!", MsgBoxStyle.Information, "NTI_Escola")
-        If (picAllex.Visible = True) Then
+        If (lblAllex.Visible = True) Then
             TextBox1.Focus()
-        ElseIf (picAllex.Visible <> True) Then
+        ElseIf (lblAllex.Visible <> True) Then
             btnConfirmar.Focus()
         End If
     End Sub

@@ -24,6 +24,8 @@ Public Class VotacaoTests
     <Fact>
     Public Sub Confirming_adds_one_vote_to_the_chosen_candidate_only()
         Dim tela = Urna()
+        Vota(tela, "")
+        Assert.Equal(0L, Votos(1))
         Vota(tela, "3")
         Assert.Equal(1L, Votos(3))
         Assert.Equal("", tela.TextBox1.Text)
